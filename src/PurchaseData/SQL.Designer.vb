@@ -34,6 +34,9 @@ Public Class PurchaseTableAdapter
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Protected Friend ReadOnly Property Adapter() As VistaDB.Provider.VistaDBDataAdapter
         Get
+            If (Me._adapter Is Nothing) Then
+                Me.InitAdapter
+            End If
             Return Me._adapter
         End Get
     End Property
@@ -41,6 +44,9 @@ Public Class PurchaseTableAdapter
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Friend Property Connection() As VistaDB.Provider.VistaDBConnection
         Get
+            If (Me._connection Is Nothing) Then
+                Me._connection = New VistaDB.Provider.VistaDBConnection(Global.My.MySettings.Default.RecordsConnectionString)
+            End If
             Return Me._connection
         End Get
         Set
@@ -84,11 +90,57 @@ Public Class PurchaseTableAdapter
     Protected ReadOnly Property CommandCollection() As VistaDB.Provider.VistaDBCommand()
         Get
             If (Me._commandCollection Is Nothing) Then
-                Me._commandCollection = New VistaDB.Provider.VistaDBCommand(-1) {}
+                Me._commandCollection = New VistaDB.Provider.VistaDBCommand() {New VistaDB.Provider.VistaDBCommand("SELECT * FROM SQLTable", Me.Connection), Me.NewCommand("SELECT * FROM SQLTable WHERE Software_Name LIKE @by", New String() {"by"}, Global.System.Data.DataRowVersion.Current)}
             End If
             Return Me._commandCollection
         End Get
     End Property
+    
+    '''<summary>
+    '''Makes the data adapter: its mapping of SQLTable to the dataset's table, and its commands, whose
+    '''parameters take the columns' values in the table's order; originals find the row as it was read.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub InitAdapter()
+        Me._adapter = New VistaDB.Provider.VistaDBDataAdapter
+        Dim columns As New Global.System.Collections.Generic.List(Of String)
+        For Each column As Global.System.Data.DataColumn In New RecordDataSet.RecordTable().Columns
+            columns.Add(column.ColumnName)
+        Next
+        Dim tableMapping As Global.System.Data.Common.DataTableMapping = Me._adapter.TableMappings.Add("SQLTable", "Table")
+        Dim values As New Global.System.Collections.Generic.List(Of String)
+        Dim sets As New Global.System.Collections.Generic.List(Of String)
+        Dim matches As New Global.System.Collections.Generic.List(Of String)
+        For Each column As String In columns
+            tableMapping.ColumnMappings.Add(column, column)
+            values.Add("@" & column)
+            sets.Add(column & " = @" & column)
+            matches.Add("(" & column & " = @Original_" & column & " OR (" & column & " IS NULL AND @Original_" & column & " IS NULL))")
+        Next
+        Dim names() As String = columns.ToArray
+        Dim where As String = " WHERE " & String.Join(" AND ", matches)
+        Me._adapter.InsertCommand = Me.NewCommand("INSERT INTO SQLTable (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", values) & ")", names, Global.System.Data.DataRowVersion.Current)
+        Me._adapter.UpdateCommand = Me.NewCommand("UPDATE SQLTable SET " & String.Join(", ", sets) & where, names, Global.System.Data.DataRowVersion.Current, Global.System.Data.DataRowVersion.Original)
+        Me._adapter.DeleteCommand = Me.NewCommand("DELETE FROM SQLTable" & where, names, Global.System.Data.DataRowVersion.Original)
+    End Sub
+    
+    '''<summary>
+    '''A command on the connection with a parameter for each column and version, in that order.
+    '''</summary>
+    <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function NewCommand(ByVal commandText As String, ByVal columns() As String, ByVal ParamArray versions() As Global.System.Data.DataRowVersion) As VistaDB.Provider.VistaDBCommand
+        Dim command As VistaDB.Provider.VistaDBCommand = New VistaDB.Provider.VistaDBCommand(commandText, Me.Connection)
+        For Each version As Global.System.Data.DataRowVersion In versions
+            For Each column As String In columns
+                Dim parameter As Global.System.Data.Common.DbParameter = command.CreateParameter
+                parameter.ParameterName = If(version = Global.System.Data.DataRowVersion.Original, "@Original_", "@") & column
+                parameter.SourceColumn = column
+                parameter.SourceVersion = version
+                command.Parameters.Add(parameter)
+            Next
+        Next
+        Return command
+    End Function
     
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Property ClearBeforeFill() As Boolean
@@ -817,7 +869,7 @@ Partial Public Class PurchaseTableAdapterManager
     Private Function UpdateUpdatedRows(ByVal dataSet As RecordDataSet, ByVal allChangedRows As System.Collections.Generic.List(Of System.Data.DataRow), ByVal allAddedRows As System.Collections.Generic.List(Of System.Data.DataRow)) As Integer
         Dim result As Integer = 0
         If (Not (Me._fieldSQLTableTableAdapter) Is Nothing) Then
-            result = (result + Me._fieldSQLTableTableAdapter.Update(dataSet.SQLTable))
+            result = (result + Me._fieldSQLTableTableAdapter.Update(dataSet.Table))
         End If
         Return result
     End Function
@@ -829,7 +881,7 @@ Partial Public Class PurchaseTableAdapterManager
     Private Function UpdateInsertedRows(ByVal dataSet As RecordDataSet, ByVal allAddedRows As System.Collections.Generic.List(Of System.Data.DataRow)) As Integer
         Dim result As Integer = 0
         If (Not (Me._fieldSQLTableTableAdapter) Is Nothing) Then
-            result = (result + Me._fieldSQLTableTableAdapter.Update(dataSet.SQLTable))
+            result = (result + Me._fieldSQLTableTableAdapter.Update(dataSet.Table))
         End If
         Return result
     End Function

@@ -184,8 +184,8 @@ Partial Class SoftwareRecordsForm
         '
         'TableAdapterManager
         '
-        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
-        Me.TableAdapterManager.TableTableAdapter = Me.TableTableAdapter
+        Me.TableAdapterManager.UseTransactions = False
+        Me.TableAdapterManager.TableAdapter = Me.TableTableAdapter
         '
         'TableBindingNavigator
         '

@@ -29,7 +29,7 @@ Public Class SoftwareRecordsForm
         If (e.Context = DataGridViewDataErrorContexts.Commit) Then
             Console.WriteLine("Commit error")
         End If
-        If (e.Context = DataGridViewDataErrorContexts.CurrencyManager) Then
+        If (e.Context = DataGridViewDataErrorContexts.CurrentCellChange) Then
             Console.WriteLine("CurrencyManager error")
         End If
         If (e.Context = DataGridViewDataErrorContexts.Parsing) Then
@@ -111,6 +111,12 @@ Public Class SoftwareRecordsForm
 
     End Sub
 
+
+    Private Sub TableBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TableBindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.TableBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.SoftwareDataSet)
+    End Sub
 
     Private Sub ExitToWindowsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToWindowsToolStripMenuItem.Click
         ' Close raises FormClosing, so leaving through the Exit menu also shows the save prompt.
