@@ -162,6 +162,13 @@ End Class
 
 Public Class DataGridViewX
     Inherits DataGridView
+
+    ' A read-only grid shows no row for new records, as on Windows; Mono's grid would show one and
+    ' add an empty record to its data source when that row is selected.
+    Protected Overrides Sub OnReadOnlyChanged(ByVal e As EventArgs)
+        MyBase.OnReadOnlyChanged(e)
+        If [ReadOnly] Then AllowUserToAddRows = False
+    End Sub
 End Class
 
 Public Class TextBoxX
