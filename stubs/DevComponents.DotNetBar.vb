@@ -106,7 +106,7 @@ Public Class TabControl
     Public Sub New()
         _strip.FlowDirection = FlowDirection.TopDown
         _strip.WrapContents = False
-        _strip.Width = 140
+        _strip.Width = 170
         _strip.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left
         Controls.Add(_strip)
         Padding = New Padding(_strip.Width, 0, 0, 0)

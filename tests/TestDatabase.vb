@@ -1,4 +1,3 @@
-Imports System.IO
 Imports VistaDB.Provider
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
