@@ -103,24 +103,14 @@ Public Class PurchaseTableAdapter
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub InitAdapter()
         Me._adapter = New VistaDB.Provider.VistaDBDataAdapter
-        Dim columns As New Global.System.Collections.Generic.List(Of String)
-        For Each column As Global.System.Data.DataColumn In New RecordDataSet.RecordTable().Columns
-            columns.Add(column.ColumnName)
-        Next
+        Dim names() As String = New RecordDataSet.RecordTable().Columns.Cast(Of Global.System.Data.DataColumn).Select(Function(column) column.ColumnName).ToArray
         Dim tableMapping As Global.System.Data.Common.DataTableMapping = Me._adapter.TableMappings.Add("SQLTable", "Table")
-        Dim values As New Global.System.Collections.Generic.List(Of String)
-        Dim sets As New Global.System.Collections.Generic.List(Of String)
-        Dim matches As New Global.System.Collections.Generic.List(Of String)
-        For Each column As String In columns
+        For Each column As String In names
             tableMapping.ColumnMappings.Add(column, column)
-            values.Add("@" & column)
-            sets.Add(column & " = @" & column)
-            matches.Add("(" & column & " = @Original_" & column & " OR (" & column & " IS NULL AND @Original_" & column & " IS NULL))")
         Next
-        Dim names() As String = columns.ToArray
-        Dim where As String = " WHERE " & String.Join(" AND ", matches)
-        Me._adapter.InsertCommand = Me.NewCommand("INSERT INTO SQLTable (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", values) & ")", names, Global.System.Data.DataRowVersion.Current)
-        Me._adapter.UpdateCommand = Me.NewCommand("UPDATE SQLTable SET " & String.Join(", ", sets) & where, names, Global.System.Data.DataRowVersion.Current, Global.System.Data.DataRowVersion.Original)
+        Dim where As String = " WHERE " & String.Join(" AND ", names.Select(Function(column) "(" & column & " = @Original_" & column & " OR (" & column & " IS NULL AND @Original_" & column & " IS NULL))"))
+        Me._adapter.InsertCommand = Me.NewCommand("INSERT INTO SQLTable (" & String.Join(", ", names) & ") VALUES (@" & String.Join(", @", names) & ")", names, Global.System.Data.DataRowVersion.Current)
+        Me._adapter.UpdateCommand = Me.NewCommand("UPDATE SQLTable SET " & String.Join(", ", names.Select(Function(column) column & " = @" & column)) & where, names, Global.System.Data.DataRowVersion.Current, Global.System.Data.DataRowVersion.Original)
         Me._adapter.DeleteCommand = Me.NewCommand("DELETE FROM SQLTable" & where, names, Global.System.Data.DataRowVersion.Original)
     End Sub
     
