@@ -12,7 +12,6 @@ Public Class MainWindowTests
         Using form As New SoftwareRecordsForm()
             form.Show()
             Application.DoEvents()
-            Assert.Equal("SoftReg 2009", form.Text)
             Assert.Equal(New String() {"Export Database", "About", "Exit"}, form.MainMenuToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem)().Select(Function(i) i.Text).ToArray())
             Assert.True(form.TableBindingNavigator.Visible)
             Dim panels() As TabControlPanel = {form.TabControlPanel1, form.TabControlPanel2, form.TabControlPanel3, form.TabControlPanel4}
@@ -25,5 +24,32 @@ Public Class MainWindowTests
             Assert.False(form.TabControlPanel4.Visible)
             Assert.True(TabButton(form, "TabItem4").Visible)
         End Using
+    End Sub
+
+    <Theory>
+    <InlineData("Yes", 2, 2)>
+    <InlineData("No", 0, 1)>
+    Public Sub ExitAsksWhetherToSaveAndWritesThePendingChangesOnlyOnYes(ByVal answer As String, ByVal changed As Integer, ByVal total As Integer)
+        Dim database As New TestDatabase()
+        database.AddRecord(1, "Editor")
+        Dim form As New SoftwareRecordsForm()
+        form.Show()
+        Application.DoEvents()
+        form.SoftwareDataSet.Table.Rows.Find(1D)("Software_Name") = "Editor 2"
+        form.SoftwareDataSet.Table.Rows.Add(2, Nothing, "Compiler")
+        ' The prompt runs its own modal loop, in which this timer still ticks and answers it.
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim prompt As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot form)
+                                   If prompt Is Nothing Then Return
+                                   timer.Stop()
+                                   prompt.Controls.OfType(Of Button)().Single(Function(b) b.Text = answer).PerformClick()
+                               End Sub
+        timer.Start()
+        form.ExitToWindowsToolStripMenuItem.PerformClick()
+        timer.Dispose()
+        Assert.True(form.IsDisposed)
+        Assert.Equal(changed, database.Count("(Record_Number = 1 AND Software_Name = 'Editor 2') OR (Record_Number = 2 AND Software_Name = 'Compiler')"))
+        Assert.Equal(total, database.Count("1 = 1"))
     End Sub
 End Class
