@@ -37,17 +37,7 @@ Public Class MainWindowTests
         Application.DoEvents()
         form.SoftwareDataSet.Table.Rows.Find(1D)("Software_Name") = "Editor 2"
         form.SoftwareDataSet.Table.Rows.Add(2, Nothing, "Compiler")
-        ' The prompt runs its own modal loop, in which this timer still ticks and answers it.
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   Dim prompt As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot form)
-                                   If prompt Is Nothing Then Return
-                                   timer.Stop()
-                                   prompt.Controls.OfType(Of Button)().Single(Function(b) b.Text = answer).PerformClick()
-                               End Sub
-        timer.Start()
-        form.ExitToWindowsToolStripMenuItem.PerformClick()
-        timer.Dispose()
+        Assert.True(Prompt.Answer(form, answer, Sub() form.ExitToWindowsToolStripMenuItem.PerformClick()))
         Assert.True(form.IsDisposed)
         Assert.Equal(changed, database.Count("(Record_Number = 1 AND Software_Name = 'Editor 2') OR (Record_Number = 2 AND Software_Name = 'Compiler')"))
         Assert.Equal(total, database.Count("1 = 1"))

@@ -30,10 +30,10 @@ Public Class TableAdapterTests
     End Sub
 
     <Fact>
-    Public Sub WindowOpensWithAnEmptyGridWhenTheDatabaseLacksTheTable()
+    Public Sub WindowSaysTheRecordsCouldNotBeLoadedAndOpensWithAnEmptyGridWhenTheDatabaseLacksTheTable()
         Dim database As New TestDatabase(withTable:=False)
         Using form As New SoftwareRecordsForm()
-            form.Show()
+            Assert.True(Prompt.Answer(form, "OK", Sub() form.Show()))
             Application.DoEvents()
             Assert.True(form.Visible)
             Assert.Equal(0, form.SoftwareDataSet.Table.Rows.Count)

@@ -16,11 +16,11 @@ Public Class SoftwareRecordsForm
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The designer sets ClearBeforeFill, so each Fill replaces the table's rows rather
-            ' than adding to them. A failed load is swallowed, and the form then opens with an
+            ' than adding to them. A failed load is reported, and the form then opens with an
             ' empty grid.
             Me.TableTableAdapter.Fill(Me.SoftwareDataSet.Table)
         Catch ex As Exception
-
+            MsgBox("The records could not be loaded: " & ex.Message, vbExclamation)
         End Try
     End Sub
     Private Sub DataGridView1_DataError(ByVal sender As Object, _
@@ -61,7 +61,7 @@ Public Class SoftwareRecordsForm
         ' The error text is cleared first so a row that no longer meets the test loses its
         ' message.
         dataGridView.Rows(e.Row.Index).ErrorText = String.Empty
-        If (Me.SoftwareDataSet.HasChanges Or Me.TableBindingSource.Current.ToString.Length > 0) Then
+        If (Me.SoftwareDataSet.HasChanges OrElse (Me.TableBindingSource.Current IsNot Nothing AndAlso CType(Me.TableBindingSource.Current, DataRowView).IsNew)) Then
             dataGridView.Rows(e.Row.Index).ErrorText = _
                   "The row has not been committed yet."
         End If
