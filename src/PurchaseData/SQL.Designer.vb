@@ -215,87 +215,87 @@ Public Class PurchaseTableAdapter
     <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
      System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Delete, true)>  _
-    Public Overridable Overloads Function Delete(ByVal Original_SQLAuto As System.Decimal, ByVal Original_Description As String, ByVal Original_SQLDate As String, ByVal Original_SQLTime As String, ByVal Original_Amount As String, ByVal Original_Period As String, ByVal Original_Last_Serviced As String, ByVal Original_Customer_to_notify As String, ByVal Original_Faults_Found As String, ByVal Original_Actions_Taken As String, ByVal Original_Job As String, ByVal Original_Machine_Model As String, ByVal Original_Serial_No As String, ByVal Original_Machine_No As String, ByVal Original_Fault_cause_based_on_environment As String, ByVal Original_Price_Paid As Global.System.Nullable(Of Decimal), ByVal Original_Quote_Price As String) As Integer
-        Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_SQLAuto,System.Decimal)
-        If (Original_Description Is Nothing) Then
+    Public Overridable Overloads Function Delete(ByVal Original_Record_Number As System.Decimal, ByVal Original_Dates As String, ByVal Original_Software_Name As String, ByVal Original_Serial_Number As String, ByVal Original_First_Name As String, ByVal Original_Last_Name As String, ByVal Original_Address As String, ByVal Original_Street As String, ByVal Original_City As String, ByVal Original_State As String, ByVal Original_Zip_Code As String, ByVal Original_Country As String, ByVal Original_Business_Phone As String, ByVal Original_Cell_Phone As String, ByVal Original_Home_Phone As String, ByVal Original_Price_Paid As Global.System.Nullable(Of Decimal), ByVal Original_E_mail As String) As Integer
+        Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_Record_Number,System.Decimal)
+        If (Original_Dates Is Nothing) Then
             Me.Adapter.DeleteCommand.Parameters(1).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.DeleteCommand.Parameters(1).Value = CType(Original_Description,String)
+            Me.Adapter.DeleteCommand.Parameters(1).Value = CType(Original_Dates,String)
         End If
-        If (Original_SQLDate Is Nothing) Then
+        If (Original_Software_Name Is Nothing) Then
             Me.Adapter.DeleteCommand.Parameters(2).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.DeleteCommand.Parameters(2).Value = CType(Original_SQLDate,String)
+            Me.Adapter.DeleteCommand.Parameters(2).Value = CType(Original_Software_Name,String)
         End If
-        If (Original_SQLTime Is Nothing) Then
+        If (Original_Serial_Number Is Nothing) Then
             Me.Adapter.DeleteCommand.Parameters(3).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.DeleteCommand.Parameters(3).Value = CType(Original_SQLTime,String)
+            Me.Adapter.DeleteCommand.Parameters(3).Value = CType(Original_Serial_Number,String)
         End If
-        If (Original_Amount Is Nothing) Then
+        If (Original_First_Name Is Nothing) Then
             Me.Adapter.DeleteCommand.Parameters(4).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.DeleteCommand.Parameters(4).Value = CType(Original_Amount,String)
+            Me.Adapter.DeleteCommand.Parameters(4).Value = CType(Original_First_Name,String)
         End If
-        If (Original_Period Is Nothing) Then
+        If (Original_Last_Name Is Nothing) Then
             Me.Adapter.DeleteCommand.Parameters(5).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.DeleteCommand.Parameters(5).Value = CType(Original_Period,String)
+            Me.Adapter.DeleteCommand.Parameters(5).Value = CType(Original_Last_Name,String)
         End If
-        If (Original_Last_Serviced Is Nothing) Then
+        If (Original_Address Is Nothing) Then
             Me.Adapter.DeleteCommand.Parameters(6).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.DeleteCommand.Parameters(6).Value = CType(Original_Last_Serviced,String)
+            Me.Adapter.DeleteCommand.Parameters(6).Value = CType(Original_Address,String)
         End If
-        If (Original_Customer_to_notify Is Nothing) Then
+        If (Original_Street Is Nothing) Then
             Me.Adapter.DeleteCommand.Parameters(7).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.DeleteCommand.Parameters(7).Value = CType(Original_Customer_to_notify,String)
+            Me.Adapter.DeleteCommand.Parameters(7).Value = CType(Original_Street,String)
         End If
-        If (Original_Faults_Found Is Nothing) Then
+        If (Original_City Is Nothing) Then
             Me.Adapter.DeleteCommand.Parameters(8).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.DeleteCommand.Parameters(8).Value = CType(Original_Faults_Found,String)
+            Me.Adapter.DeleteCommand.Parameters(8).Value = CType(Original_City,String)
         End If
-        If (Original_Actions_Taken Is Nothing) Then
+        If (Original_State Is Nothing) Then
             Me.Adapter.DeleteCommand.Parameters(9).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.DeleteCommand.Parameters(9).Value = CType(Original_Actions_Taken,String)
+            Me.Adapter.DeleteCommand.Parameters(9).Value = CType(Original_State,String)
         End If
-        If (Original_Job Is Nothing) Then
+        If (Original_Zip_Code Is Nothing) Then
             Me.Adapter.DeleteCommand.Parameters(10).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.DeleteCommand.Parameters(10).Value = CType(Original_Job,String)
+            Me.Adapter.DeleteCommand.Parameters(10).Value = CType(Original_Zip_Code,String)
         End If
-        If (Original_Machine_Model Is Nothing) Then
+        If (Original_Country Is Nothing) Then
             Me.Adapter.DeleteCommand.Parameters(11).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.DeleteCommand.Parameters(11).Value = CType(Original_Machine_Model,String)
+            Me.Adapter.DeleteCommand.Parameters(11).Value = CType(Original_Country,String)
         End If
-        If (Original_Serial_No Is Nothing) Then
+        If (Original_Business_Phone Is Nothing) Then
             Me.Adapter.DeleteCommand.Parameters(12).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.DeleteCommand.Parameters(12).Value = CType(Original_Serial_No,String)
+            Me.Adapter.DeleteCommand.Parameters(12).Value = CType(Original_Business_Phone,String)
         End If
-        If (Original_Machine_No Is Nothing) Then
+        If (Original_Cell_Phone Is Nothing) Then
             Me.Adapter.DeleteCommand.Parameters(13).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.DeleteCommand.Parameters(13).Value = CType(Original_Machine_No,String)
+            Me.Adapter.DeleteCommand.Parameters(13).Value = CType(Original_Cell_Phone,String)
         End If
-        If (Original_Fault_cause_based_on_environment Is Nothing) Then
+        If (Original_Home_Phone Is Nothing) Then
             Me.Adapter.DeleteCommand.Parameters(14).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.DeleteCommand.Parameters(14).Value = CType(Original_Fault_cause_based_on_environment,String)
+            Me.Adapter.DeleteCommand.Parameters(14).Value = CType(Original_Home_Phone,String)
         End If
         If (Original_Price_Paid.HasValue = true) Then
             Me.Adapter.DeleteCommand.Parameters(15).Value = CType(Original_Price_Paid.Value,System.Decimal)
         Else
             Me.Adapter.DeleteCommand.Parameters(15).Value = CType(System.DBNull.Value,Object)
         End If
-        If (Original_Quote_Price Is Nothing) Then
+        If (Original_E_mail Is Nothing) Then
             Me.Adapter.DeleteCommand.Parameters(16).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.DeleteCommand.Parameters(16).Value = CType(Original_Quote_Price,String)
+            Me.Adapter.DeleteCommand.Parameters(16).Value = CType(Original_E_mail,String)
         End If
         Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
         If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
@@ -315,87 +315,87 @@ Public Class PurchaseTableAdapter
     <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
      System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Insert, true)>  _
-    Public Overridable Overloads Function Insert(ByVal SQLAuto As System.Decimal, ByVal Description As String, ByVal SQLDate As String, ByVal SQLTime As String, ByVal Amount As String, ByVal Period As String, ByVal Last_Serviced As String, ByVal Customer_to_notify As String, ByVal Faults_Found As String, ByVal Actions_Taken As String, ByVal Job As String, ByVal Machine_Model As String, ByVal Serial_No As String, ByVal Machine_No As String, ByVal Fault_cause_based_on_environment As String, ByVal Price_Paid As Global.System.Nullable(Of Decimal), ByVal Quote_Price As String) As Integer
-        Me.Adapter.InsertCommand.Parameters(0).Value = CType(SQLAuto,System.Decimal)
-        If (Description Is Nothing) Then
+    Public Overridable Overloads Function Insert(ByVal Record_Number As System.Decimal, ByVal Dates As String, ByVal Software_Name As String, ByVal Serial_Number As String, ByVal First_Name As String, ByVal Last_Name As String, ByVal Address As String, ByVal Street As String, ByVal City As String, ByVal State As String, ByVal Zip_Code As String, ByVal Country As String, ByVal Business_Phone As String, ByVal Cell_Phone As String, ByVal Home_Phone As String, ByVal Price_Paid As Global.System.Nullable(Of Decimal), ByVal E_mail As String) As Integer
+        Me.Adapter.InsertCommand.Parameters(0).Value = CType(Record_Number,System.Decimal)
+        If (Dates Is Nothing) Then
             Me.Adapter.InsertCommand.Parameters(1).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.InsertCommand.Parameters(1).Value = CType(Description,String)
+            Me.Adapter.InsertCommand.Parameters(1).Value = CType(Dates,String)
         End If
-        If (SQLDate Is Nothing) Then
+        If (Software_Name Is Nothing) Then
             Me.Adapter.InsertCommand.Parameters(2).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.InsertCommand.Parameters(2).Value = CType(SQLDate,String)
+            Me.Adapter.InsertCommand.Parameters(2).Value = CType(Software_Name,String)
         End If
-        If (SQLTime Is Nothing) Then
+        If (Serial_Number Is Nothing) Then
             Me.Adapter.InsertCommand.Parameters(3).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.InsertCommand.Parameters(3).Value = CType(SQLTime,String)
+            Me.Adapter.InsertCommand.Parameters(3).Value = CType(Serial_Number,String)
         End If
-        If (Amount Is Nothing) Then
+        If (First_Name Is Nothing) Then
             Me.Adapter.InsertCommand.Parameters(4).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.InsertCommand.Parameters(4).Value = CType(Amount,String)
+            Me.Adapter.InsertCommand.Parameters(4).Value = CType(First_Name,String)
         End If
-        If (Period Is Nothing) Then
+        If (Last_Name Is Nothing) Then
             Me.Adapter.InsertCommand.Parameters(5).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.InsertCommand.Parameters(5).Value = CType(Period,String)
+            Me.Adapter.InsertCommand.Parameters(5).Value = CType(Last_Name,String)
         End If
-        If (Last_Serviced Is Nothing) Then
+        If (Address Is Nothing) Then
             Me.Adapter.InsertCommand.Parameters(6).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.InsertCommand.Parameters(6).Value = CType(Last_Serviced,String)
+            Me.Adapter.InsertCommand.Parameters(6).Value = CType(Address,String)
         End If
-        If (Customer_to_notify Is Nothing) Then
+        If (Street Is Nothing) Then
             Me.Adapter.InsertCommand.Parameters(7).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.InsertCommand.Parameters(7).Value = CType(Customer_to_notify,String)
+            Me.Adapter.InsertCommand.Parameters(7).Value = CType(Street,String)
         End If
-        If (Faults_Found Is Nothing) Then
+        If (City Is Nothing) Then
             Me.Adapter.InsertCommand.Parameters(8).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.InsertCommand.Parameters(8).Value = CType(Faults_Found,String)
+            Me.Adapter.InsertCommand.Parameters(8).Value = CType(City,String)
         End If
-        If (Actions_Taken Is Nothing) Then
+        If (State Is Nothing) Then
             Me.Adapter.InsertCommand.Parameters(9).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.InsertCommand.Parameters(9).Value = CType(Actions_Taken,String)
+            Me.Adapter.InsertCommand.Parameters(9).Value = CType(State,String)
         End If
-        If (Job Is Nothing) Then
+        If (Zip_Code Is Nothing) Then
             Me.Adapter.InsertCommand.Parameters(10).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.InsertCommand.Parameters(10).Value = CType(Job,String)
+            Me.Adapter.InsertCommand.Parameters(10).Value = CType(Zip_Code,String)
         End If
-        If (Machine_Model Is Nothing) Then
+        If (Country Is Nothing) Then
             Me.Adapter.InsertCommand.Parameters(11).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.InsertCommand.Parameters(11).Value = CType(Machine_Model,String)
+            Me.Adapter.InsertCommand.Parameters(11).Value = CType(Country,String)
         End If
-        If (Serial_No Is Nothing) Then
+        If (Business_Phone Is Nothing) Then
             Me.Adapter.InsertCommand.Parameters(12).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.InsertCommand.Parameters(12).Value = CType(Serial_No,String)
+            Me.Adapter.InsertCommand.Parameters(12).Value = CType(Business_Phone,String)
         End If
-        If (Machine_No Is Nothing) Then
+        If (Cell_Phone Is Nothing) Then
             Me.Adapter.InsertCommand.Parameters(13).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.InsertCommand.Parameters(13).Value = CType(Machine_No,String)
+            Me.Adapter.InsertCommand.Parameters(13).Value = CType(Cell_Phone,String)
         End If
-        If (Fault_cause_based_on_environment Is Nothing) Then
+        If (Home_Phone Is Nothing) Then
             Me.Adapter.InsertCommand.Parameters(14).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.InsertCommand.Parameters(14).Value = CType(Fault_cause_based_on_environment,String)
+            Me.Adapter.InsertCommand.Parameters(14).Value = CType(Home_Phone,String)
         End If
         If (Price_Paid.HasValue = true) Then
             Me.Adapter.InsertCommand.Parameters(15).Value = CType(Price_Paid.Value,System.Decimal)
         Else
             Me.Adapter.InsertCommand.Parameters(15).Value = CType(System.DBNull.Value,Object)
         End If
-        If (Quote_Price Is Nothing) Then
+        If (E_mail Is Nothing) Then
             Me.Adapter.InsertCommand.Parameters(16).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.InsertCommand.Parameters(16).Value = CType(Quote_Price,String)
+            Me.Adapter.InsertCommand.Parameters(16).Value = CType(E_mail,String)
         End If
         Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
         If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
@@ -415,168 +415,168 @@ Public Class PurchaseTableAdapter
     <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
      System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Update, true)>  _
-    Public Overridable Overloads Function Update(ByVal SQLAuto As System.Decimal, ByVal Description As String, ByVal SQLDate As String, ByVal SQLTime As String, ByVal Amount As String, ByVal Period As String, ByVal Last_Serviced As String, ByVal Customer_to_notify As String, ByVal Faults_Found As String, ByVal Actions_Taken As String, ByVal Job As String, ByVal Machine_Model As String, ByVal Serial_No As String, ByVal Machine_No As String, ByVal Fault_cause_based_on_environment As String, ByVal Price_Paid As Global.System.Nullable(Of Decimal), ByVal Quote_Price As String, ByVal Original_SQLAuto As System.Decimal, ByVal Original_Description As String, ByVal Original_SQLDate As String, ByVal Original_SQLTime As String, ByVal Original_Amount As String, ByVal Original_Period As String, ByVal Original_Last_Serviced As String, ByVal Original_Customer_to_notify As String, ByVal Original_Faults_Found As String, ByVal Original_Actions_Taken As String, ByVal Original_Job As String, ByVal Original_Machine_Model As String, ByVal Original_Serial_No As String, ByVal Original_Machine_No As String, ByVal Original_Fault_cause_based_on_environment As String, ByVal Original_Price_Paid As Global.System.Nullable(Of Decimal), ByVal Original_Quote_Price As String) As Integer
-        Me.Adapter.UpdateCommand.Parameters(0).Value = CType(SQLAuto,System.Decimal)
-        If (Description Is Nothing) Then
+    Public Overridable Overloads Function Update(ByVal Record_Number As System.Decimal, ByVal Dates As String, ByVal Software_Name As String, ByVal Serial_Number As String, ByVal First_Name As String, ByVal Last_Name As String, ByVal Address As String, ByVal Street As String, ByVal City As String, ByVal State As String, ByVal Zip_Code As String, ByVal Country As String, ByVal Business_Phone As String, ByVal Cell_Phone As String, ByVal Home_Phone As String, ByVal Price_Paid As Global.System.Nullable(Of Decimal), ByVal E_mail As String, ByVal Original_Record_Number As System.Decimal, ByVal Original_Dates As String, ByVal Original_Software_Name As String, ByVal Original_Serial_Number As String, ByVal Original_First_Name As String, ByVal Original_Last_Name As String, ByVal Original_Address As String, ByVal Original_Street As String, ByVal Original_City As String, ByVal Original_State As String, ByVal Original_Zip_Code As String, ByVal Original_Country As String, ByVal Original_Business_Phone As String, ByVal Original_Cell_Phone As String, ByVal Original_Home_Phone As String, ByVal Original_Price_Paid As Global.System.Nullable(Of Decimal), ByVal Original_E_mail As String) As Integer
+        Me.Adapter.UpdateCommand.Parameters(0).Value = CType(Record_Number,System.Decimal)
+        If (Dates Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(1).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(1).Value = CType(Description,String)
+            Me.Adapter.UpdateCommand.Parameters(1).Value = CType(Dates,String)
         End If
-        If (SQLDate Is Nothing) Then
+        If (Software_Name Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(2).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(2).Value = CType(SQLDate,String)
+            Me.Adapter.UpdateCommand.Parameters(2).Value = CType(Software_Name,String)
         End If
-        If (SQLTime Is Nothing) Then
+        If (Serial_Number Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(3).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(3).Value = CType(SQLTime,String)
+            Me.Adapter.UpdateCommand.Parameters(3).Value = CType(Serial_Number,String)
         End If
-        If (Amount Is Nothing) Then
+        If (First_Name Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(4).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(4).Value = CType(Amount,String)
+            Me.Adapter.UpdateCommand.Parameters(4).Value = CType(First_Name,String)
         End If
-        If (Period Is Nothing) Then
+        If (Last_Name Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(5).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Period,String)
+            Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Last_Name,String)
         End If
-        If (Last_Serviced Is Nothing) Then
+        If (Address Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(6).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(6).Value = CType(Last_Serviced,String)
+            Me.Adapter.UpdateCommand.Parameters(6).Value = CType(Address,String)
         End If
-        If (Customer_to_notify Is Nothing) Then
+        If (Street Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(7).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(7).Value = CType(Customer_to_notify,String)
+            Me.Adapter.UpdateCommand.Parameters(7).Value = CType(Street,String)
         End If
-        If (Faults_Found Is Nothing) Then
+        If (City Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(8).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(8).Value = CType(Faults_Found,String)
+            Me.Adapter.UpdateCommand.Parameters(8).Value = CType(City,String)
         End If
-        If (Actions_Taken Is Nothing) Then
+        If (State Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(9).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(9).Value = CType(Actions_Taken,String)
+            Me.Adapter.UpdateCommand.Parameters(9).Value = CType(State,String)
         End If
-        If (Job Is Nothing) Then
+        If (Zip_Code Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(10).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(10).Value = CType(Job,String)
+            Me.Adapter.UpdateCommand.Parameters(10).Value = CType(Zip_Code,String)
         End If
-        If (Machine_Model Is Nothing) Then
+        If (Country Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(11).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(11).Value = CType(Machine_Model,String)
+            Me.Adapter.UpdateCommand.Parameters(11).Value = CType(Country,String)
         End If
-        If (Serial_No Is Nothing) Then
+        If (Business_Phone Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(12).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(12).Value = CType(Serial_No,String)
+            Me.Adapter.UpdateCommand.Parameters(12).Value = CType(Business_Phone,String)
         End If
-        If (Machine_No Is Nothing) Then
+        If (Cell_Phone Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(13).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(13).Value = CType(Machine_No,String)
+            Me.Adapter.UpdateCommand.Parameters(13).Value = CType(Cell_Phone,String)
         End If
-        If (Fault_cause_based_on_environment Is Nothing) Then
+        If (Home_Phone Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(14).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(14).Value = CType(Fault_cause_based_on_environment,String)
+            Me.Adapter.UpdateCommand.Parameters(14).Value = CType(Home_Phone,String)
         End If
         If (Price_Paid.HasValue = true) Then
             Me.Adapter.UpdateCommand.Parameters(15).Value = CType(Price_Paid.Value,System.Decimal)
         Else
             Me.Adapter.UpdateCommand.Parameters(15).Value = CType(System.DBNull.Value,Object)
         End If
-        If (Quote_Price Is Nothing) Then
+        If (E_mail Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(16).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(16).Value = CType(Quote_Price,String)
+            Me.Adapter.UpdateCommand.Parameters(16).Value = CType(E_mail,String)
         End If
-        Me.Adapter.UpdateCommand.Parameters(17).Value = CType(Original_SQLAuto,System.Decimal)
-        If (Original_Description Is Nothing) Then
+        Me.Adapter.UpdateCommand.Parameters(17).Value = CType(Original_Record_Number,System.Decimal)
+        If (Original_Dates Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(18).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(18).Value = CType(Original_Description,String)
+            Me.Adapter.UpdateCommand.Parameters(18).Value = CType(Original_Dates,String)
         End If
-        If (Original_SQLDate Is Nothing) Then
+        If (Original_Software_Name Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(19).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(19).Value = CType(Original_SQLDate,String)
+            Me.Adapter.UpdateCommand.Parameters(19).Value = CType(Original_Software_Name,String)
         End If
-        If (Original_SQLTime Is Nothing) Then
+        If (Original_Serial_Number Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(20).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(20).Value = CType(Original_SQLTime,String)
+            Me.Adapter.UpdateCommand.Parameters(20).Value = CType(Original_Serial_Number,String)
         End If
-        If (Original_Amount Is Nothing) Then
+        If (Original_First_Name Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(21).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(21).Value = CType(Original_Amount,String)
+            Me.Adapter.UpdateCommand.Parameters(21).Value = CType(Original_First_Name,String)
         End If
-        If (Original_Period Is Nothing) Then
+        If (Original_Last_Name Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(22).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(22).Value = CType(Original_Period,String)
+            Me.Adapter.UpdateCommand.Parameters(22).Value = CType(Original_Last_Name,String)
         End If
-        If (Original_Last_Serviced Is Nothing) Then
+        If (Original_Address Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(23).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(23).Value = CType(Original_Last_Serviced,String)
+            Me.Adapter.UpdateCommand.Parameters(23).Value = CType(Original_Address,String)
         End If
-        If (Original_Customer_to_notify Is Nothing) Then
+        If (Original_Street Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(24).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(24).Value = CType(Original_Customer_to_notify,String)
+            Me.Adapter.UpdateCommand.Parameters(24).Value = CType(Original_Street,String)
         End If
-        If (Original_Faults_Found Is Nothing) Then
+        If (Original_City Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(25).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(25).Value = CType(Original_Faults_Found,String)
+            Me.Adapter.UpdateCommand.Parameters(25).Value = CType(Original_City,String)
         End If
-        If (Original_Actions_Taken Is Nothing) Then
+        If (Original_State Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(26).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(26).Value = CType(Original_Actions_Taken,String)
+            Me.Adapter.UpdateCommand.Parameters(26).Value = CType(Original_State,String)
         End If
-        If (Original_Job Is Nothing) Then
+        If (Original_Zip_Code Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(27).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(27).Value = CType(Original_Job,String)
+            Me.Adapter.UpdateCommand.Parameters(27).Value = CType(Original_Zip_Code,String)
         End If
-        If (Original_Machine_Model Is Nothing) Then
+        If (Original_Country Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(28).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(28).Value = CType(Original_Machine_Model,String)
+            Me.Adapter.UpdateCommand.Parameters(28).Value = CType(Original_Country,String)
         End If
-        If (Original_Serial_No Is Nothing) Then
+        If (Original_Business_Phone Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(29).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(29).Value = CType(Original_Serial_No,String)
+            Me.Adapter.UpdateCommand.Parameters(29).Value = CType(Original_Business_Phone,String)
         End If
-        If (Original_Machine_No Is Nothing) Then
+        If (Original_Cell_Phone Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(30).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(30).Value = CType(Original_Machine_No,String)
+            Me.Adapter.UpdateCommand.Parameters(30).Value = CType(Original_Cell_Phone,String)
         End If
-        If (Original_Fault_cause_based_on_environment Is Nothing) Then
+        If (Original_Home_Phone Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(31).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(31).Value = CType(Original_Fault_cause_based_on_environment,String)
+            Me.Adapter.UpdateCommand.Parameters(31).Value = CType(Original_Home_Phone,String)
         End If
         If (Original_Price_Paid.HasValue = true) Then
             Me.Adapter.UpdateCommand.Parameters(32).Value = CType(Original_Price_Paid.Value,System.Decimal)
         Else
             Me.Adapter.UpdateCommand.Parameters(32).Value = CType(System.DBNull.Value,Object)
         End If
-        If (Original_Quote_Price Is Nothing) Then
+        If (Original_E_mail Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(33).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(33).Value = CType(Original_Quote_Price,String)
+            Me.Adapter.UpdateCommand.Parameters(33).Value = CType(Original_E_mail,String)
         End If
         Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
         If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
@@ -596,168 +596,168 @@ Public Class PurchaseTableAdapter
     <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
      System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Update, true)>  _
-    Public Overridable Overloads Function Update(ByVal Description As String, ByVal SQLDate As String, ByVal SQLTime As String, ByVal Amount As String, ByVal Period As String, ByVal Last_Serviced As String, ByVal Customer_to_notify As String, ByVal Faults_Found As String, ByVal Actions_Taken As String, ByVal Job As String, ByVal Machine_Model As String, ByVal Serial_No As String, ByVal Machine_No As String, ByVal Fault_cause_based_on_environment As String, ByVal Price_Paid As Global.System.Nullable(Of Decimal), ByVal Quote_Price As String, ByVal Original_SQLAuto As System.Decimal, ByVal Original_Description As String, ByVal Original_SQLDate As String, ByVal Original_SQLTime As String, ByVal Original_Amount As String, ByVal Original_Period As String, ByVal Original_Last_Serviced As String, ByVal Original_Customer_to_notify As String, ByVal Original_Faults_Found As String, ByVal Original_Actions_Taken As String, ByVal Original_Job As String, ByVal Original_Machine_Model As String, ByVal Original_Serial_No As String, ByVal Original_Machine_No As String, ByVal Original_Fault_cause_based_on_environment As String, ByVal Original_Price_Paid As Global.System.Nullable(Of Decimal), ByVal Original_Quote_Price As String) As Integer
-        Me.Adapter.UpdateCommand.Parameters(0).Value = CType(Original_SQLAuto,System.Decimal)
-        If (Description Is Nothing) Then
+    Public Overridable Overloads Function Update(ByVal Dates As String, ByVal Software_Name As String, ByVal Serial_Number As String, ByVal First_Name As String, ByVal Last_Name As String, ByVal Address As String, ByVal Street As String, ByVal City As String, ByVal State As String, ByVal Zip_Code As String, ByVal Country As String, ByVal Business_Phone As String, ByVal Cell_Phone As String, ByVal Home_Phone As String, ByVal Price_Paid As Global.System.Nullable(Of Decimal), ByVal E_mail As String, ByVal Original_Record_Number As System.Decimal, ByVal Original_Dates As String, ByVal Original_Software_Name As String, ByVal Original_Serial_Number As String, ByVal Original_First_Name As String, ByVal Original_Last_Name As String, ByVal Original_Address As String, ByVal Original_Street As String, ByVal Original_City As String, ByVal Original_State As String, ByVal Original_Zip_Code As String, ByVal Original_Country As String, ByVal Original_Business_Phone As String, ByVal Original_Cell_Phone As String, ByVal Original_Home_Phone As String, ByVal Original_Price_Paid As Global.System.Nullable(Of Decimal), ByVal Original_E_mail As String) As Integer
+        Me.Adapter.UpdateCommand.Parameters(0).Value = CType(Original_Record_Number,System.Decimal)
+        If (Dates Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(1).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(1).Value = CType(Description,String)
+            Me.Adapter.UpdateCommand.Parameters(1).Value = CType(Dates,String)
         End If
-        If (SQLDate Is Nothing) Then
+        If (Software_Name Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(2).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(2).Value = CType(SQLDate,String)
+            Me.Adapter.UpdateCommand.Parameters(2).Value = CType(Software_Name,String)
         End If
-        If (SQLTime Is Nothing) Then
+        If (Serial_Number Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(3).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(3).Value = CType(SQLTime,String)
+            Me.Adapter.UpdateCommand.Parameters(3).Value = CType(Serial_Number,String)
         End If
-        If (Amount Is Nothing) Then
+        If (First_Name Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(4).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(4).Value = CType(Amount,String)
+            Me.Adapter.UpdateCommand.Parameters(4).Value = CType(First_Name,String)
         End If
-        If (Period Is Nothing) Then
+        If (Last_Name Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(5).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Period,String)
+            Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Last_Name,String)
         End If
-        If (Last_Serviced Is Nothing) Then
+        If (Address Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(6).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(6).Value = CType(Last_Serviced,String)
+            Me.Adapter.UpdateCommand.Parameters(6).Value = CType(Address,String)
         End If
-        If (Customer_to_notify Is Nothing) Then
+        If (Street Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(7).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(7).Value = CType(Customer_to_notify,String)
+            Me.Adapter.UpdateCommand.Parameters(7).Value = CType(Street,String)
         End If
-        If (Faults_Found Is Nothing) Then
+        If (City Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(8).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(8).Value = CType(Faults_Found,String)
+            Me.Adapter.UpdateCommand.Parameters(8).Value = CType(City,String)
         End If
-        If (Actions_Taken Is Nothing) Then
+        If (State Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(9).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(9).Value = CType(Actions_Taken,String)
+            Me.Adapter.UpdateCommand.Parameters(9).Value = CType(State,String)
         End If
-        If (Job Is Nothing) Then
+        If (Zip_Code Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(10).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(10).Value = CType(Job,String)
+            Me.Adapter.UpdateCommand.Parameters(10).Value = CType(Zip_Code,String)
         End If
-        If (Machine_Model Is Nothing) Then
+        If (Country Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(11).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(11).Value = CType(Machine_Model,String)
+            Me.Adapter.UpdateCommand.Parameters(11).Value = CType(Country,String)
         End If
-        If (Serial_No Is Nothing) Then
+        If (Business_Phone Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(12).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(12).Value = CType(Serial_No,String)
+            Me.Adapter.UpdateCommand.Parameters(12).Value = CType(Business_Phone,String)
         End If
-        If (Machine_No Is Nothing) Then
+        If (Cell_Phone Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(13).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(13).Value = CType(Machine_No,String)
+            Me.Adapter.UpdateCommand.Parameters(13).Value = CType(Cell_Phone,String)
         End If
-        If (Fault_cause_based_on_environment Is Nothing) Then
+        If (Home_Phone Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(14).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(14).Value = CType(Fault_cause_based_on_environment,String)
+            Me.Adapter.UpdateCommand.Parameters(14).Value = CType(Home_Phone,String)
         End If
         If (Price_Paid.HasValue = true) Then
             Me.Adapter.UpdateCommand.Parameters(15).Value = CType(Price_Paid.Value,System.Decimal)
         Else
             Me.Adapter.UpdateCommand.Parameters(15).Value = CType(System.DBNull.Value,Object)
         End If
-        If (Quote_Price Is Nothing) Then
+        If (E_mail Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(16).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(16).Value = CType(Quote_Price,String)
+            Me.Adapter.UpdateCommand.Parameters(16).Value = CType(E_mail,String)
         End If
-        Me.Adapter.UpdateCommand.Parameters(17).Value = CType(Original_SQLAuto,System.Decimal)
-        If (Original_Description Is Nothing) Then
+        Me.Adapter.UpdateCommand.Parameters(17).Value = CType(Original_Record_Number,System.Decimal)
+        If (Original_Dates Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(18).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(18).Value = CType(Original_Description,String)
+            Me.Adapter.UpdateCommand.Parameters(18).Value = CType(Original_Dates,String)
         End If
-        If (Original_SQLDate Is Nothing) Then
+        If (Original_Software_Name Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(19).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(19).Value = CType(Original_SQLDate,String)
+            Me.Adapter.UpdateCommand.Parameters(19).Value = CType(Original_Software_Name,String)
         End If
-        If (Original_SQLTime Is Nothing) Then
+        If (Original_Serial_Number Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(20).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(20).Value = CType(Original_SQLTime,String)
+            Me.Adapter.UpdateCommand.Parameters(20).Value = CType(Original_Serial_Number,String)
         End If
-        If (Original_Amount Is Nothing) Then
+        If (Original_First_Name Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(21).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(21).Value = CType(Original_Amount,String)
+            Me.Adapter.UpdateCommand.Parameters(21).Value = CType(Original_First_Name,String)
         End If
-        If (Original_Period Is Nothing) Then
+        If (Original_Last_Name Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(22).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(22).Value = CType(Original_Period,String)
+            Me.Adapter.UpdateCommand.Parameters(22).Value = CType(Original_Last_Name,String)
         End If
-        If (Original_Last_Serviced Is Nothing) Then
+        If (Original_Address Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(23).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(23).Value = CType(Original_Last_Serviced,String)
+            Me.Adapter.UpdateCommand.Parameters(23).Value = CType(Original_Address,String)
         End If
-        If (Original_Customer_to_notify Is Nothing) Then
+        If (Original_Street Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(24).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(24).Value = CType(Original_Customer_to_notify,String)
+            Me.Adapter.UpdateCommand.Parameters(24).Value = CType(Original_Street,String)
         End If
-        If (Original_Faults_Found Is Nothing) Then
+        If (Original_City Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(25).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(25).Value = CType(Original_Faults_Found,String)
+            Me.Adapter.UpdateCommand.Parameters(25).Value = CType(Original_City,String)
         End If
-        If (Original_Actions_Taken Is Nothing) Then
+        If (Original_State Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(26).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(26).Value = CType(Original_Actions_Taken,String)
+            Me.Adapter.UpdateCommand.Parameters(26).Value = CType(Original_State,String)
         End If
-        If (Original_Job Is Nothing) Then
+        If (Original_Zip_Code Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(27).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(27).Value = CType(Original_Job,String)
+            Me.Adapter.UpdateCommand.Parameters(27).Value = CType(Original_Zip_Code,String)
         End If
-        If (Original_Machine_Model Is Nothing) Then
+        If (Original_Country Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(28).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(28).Value = CType(Original_Machine_Model,String)
+            Me.Adapter.UpdateCommand.Parameters(28).Value = CType(Original_Country,String)
         End If
-        If (Original_Serial_No Is Nothing) Then
+        If (Original_Business_Phone Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(29).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(29).Value = CType(Original_Serial_No,String)
+            Me.Adapter.UpdateCommand.Parameters(29).Value = CType(Original_Business_Phone,String)
         End If
-        If (Original_Machine_No Is Nothing) Then
+        If (Original_Cell_Phone Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(30).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(30).Value = CType(Original_Machine_No,String)
+            Me.Adapter.UpdateCommand.Parameters(30).Value = CType(Original_Cell_Phone,String)
         End If
-        If (Original_Fault_cause_based_on_environment Is Nothing) Then
+        If (Original_Home_Phone Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(31).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(31).Value = CType(Original_Fault_cause_based_on_environment,String)
+            Me.Adapter.UpdateCommand.Parameters(31).Value = CType(Original_Home_Phone,String)
         End If
         If (Original_Price_Paid.HasValue = true) Then
             Me.Adapter.UpdateCommand.Parameters(32).Value = CType(Original_Price_Paid.Value,System.Decimal)
         Else
             Me.Adapter.UpdateCommand.Parameters(32).Value = CType(System.DBNull.Value,Object)
         End If
-        If (Original_Quote_Price Is Nothing) Then
+        If (Original_E_mail Is Nothing) Then
             Me.Adapter.UpdateCommand.Parameters(33).Value = CType(System.DBNull.Value,Object)
         Else
-            Me.Adapter.UpdateCommand.Parameters(33).Value = CType(Original_Quote_Price,String)
+            Me.Adapter.UpdateCommand.Parameters(33).Value = CType(Original_E_mail,String)
         End If
         Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
         If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
