@@ -789,9 +789,9 @@ Partial Public Class PurchaseTableAdapterManager
     
     Private _updateOrder As UpdateOrderOption
     
-    Private _fieldSQLTableTableAdapter As PurchaseTableAdapter
+    Private _tableAdapter As PurchaseTableAdapter
     
-    Private _backupDataSetBeforeUpdate As Boolean
+    Private _useTransactions As Boolean
     
     Private _connection As System.Data.IDbConnection
     
@@ -811,20 +811,20 @@ Partial Public Class PurchaseTableAdapterManager
      "System.Drawing.Design.UITypeEditor")>  _
     Public Property TableAdapter() As PurchaseTableAdapter
         Get
-            Return _fieldSQLTableTableAdapter
+            Return _tableAdapter
         End Get
         Set
-            _fieldSQLTableTableAdapter = value
+            _tableAdapter = value
         End Set
     End Property
     
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Property UseTransactions() As Boolean
         Get
-            Return _backupDataSetBeforeUpdate
+            Return _useTransactions
         End Get
         Set
-            _backupDataSetBeforeUpdate = value
+            _useTransactions = value
         End Set
     End Property
     
@@ -844,8 +844,8 @@ Partial Public Class PurchaseTableAdapterManager
     Public ReadOnly Property AdapterCount() As Integer
         Get
             Dim count As Integer = 0
-            If ((Not (Me._fieldSQLTableTableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._fieldSQLTableTableAdapter.Connection) = true)) Then
+            If ((Not (Me._tableAdapter) Is Nothing)  _
+                        AndAlso (Me.MatchTableAdapterConnection(Me._tableAdapter.Connection) = true)) Then
                 count = (count + 1)
             End If
             Return count
@@ -858,8 +858,8 @@ Partial Public Class PurchaseTableAdapterManager
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function UpdateUpdatedRows(ByVal dataSet As RecordDataSet, ByVal allChangedRows As System.Collections.Generic.List(Of System.Data.DataRow), ByVal allAddedRows As System.Collections.Generic.List(Of System.Data.DataRow)) As Integer
         Dim result As Integer = 0
-        If (Not (Me._fieldSQLTableTableAdapter) Is Nothing) Then
-            result = (result + Me._fieldSQLTableTableAdapter.Update(dataSet.Table))
+        If (Not (Me._tableAdapter) Is Nothing) Then
+            result = (result + Me._tableAdapter.Update(dataSet.Table))
         End If
         Return result
     End Function
@@ -870,8 +870,8 @@ Partial Public Class PurchaseTableAdapterManager
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function UpdateInsertedRows(ByVal dataSet As RecordDataSet, ByVal allAddedRows As System.Collections.Generic.List(Of System.Data.DataRow)) As Integer
         Dim result As Integer = 0
-        If (Not (Me._fieldSQLTableTableAdapter) Is Nothing) Then
-            result = (result + Me._fieldSQLTableTableAdapter.Update(dataSet.Table))
+        If (Not (Me._tableAdapter) Is Nothing) Then
+            result = (result + Me._tableAdapter.Update(dataSet.Table))
         End If
         Return result
     End Function
