@@ -13,7 +13,7 @@ Public Class SoftwareRecordsForm
 
     Dim objbindingsource
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SoftwareRecordsForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The designer sets ClearBeforeFill, so each Fill replaces the table's rows rather
             ' than adding to them. A failed load is reported, and the form then opens with an
