@@ -103,7 +103,7 @@ Public Class SoftwareRecordsForm
     Private Sub SoftwareRecordsForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing always goes ahead whatever the answer, because e.Cancel is never set. Answering
         ' No drops any changes not yet saved.
-        Dim notif_save = CStr(MsgBox("Save Configuration Settings did you save this form before or did you make any changes which you wish to save? - Click YES to SAVE settings, *** WARNING: Clicking OK will IGNORE any changes made in this form. *** ", vbYesNo, "SAVE Settings"))
+        Dim notif_save = MsgBox("Save Configuration Settings did you save this form before or did you make any changes which you wish to save? - Click YES to SAVE settings, *** WARNING: Clicking OK will IGNORE any changes made in this form. *** ", vbYesNo, "SAVE Settings")
         If notif_save = vbYes Then
             ' save settings here
             Me.TableBindingNavigatorSaveItem.PerformClick()
